@@ -300,7 +300,7 @@ Partial Public Class 主页
         Dim x As String
 
 
-        x = Web浏览器.Url.ToString
+        x = Web浏览器.Url.LocalPath
 
         Try
 

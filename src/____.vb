@@ -7,12 +7,6 @@ Module 公共模块
 
 
 
-    Public Declare Function 移动窗体SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Boolean
-    ''' <summary>
-    ''' The mouse capture is released first so that the system move loop started by SendMessage
-    ''' receives the mouse input.
-    ''' </summary>
-    Public Declare Function 移动窗体ReleaseCapture Lib "user32" Alias "ReleaseCapture" () As Boolean
     Public Const WM_SYSCOMMAND As Integer = &H112
     ''' <summary>
     ''' SC_MOVE + HTCAPTION = &amp;HF012, which moves the window as if its caption were being
@@ -208,18 +202,6 @@ Module 公共模块
 
 
     '###############################################################################################################################
-
-    '   INI 函数声明
-    Public Declare Function GetPrivateProfileString Lib "kernel32" Alias _
-      "GetPrivateProfileStringA" (ByVal lpApplicationName As String, _
-      ByVal lpKeyName As String, ByVal lpDefault As String, _
-      ByVal lpReturnedString As String, ByVal nSize As Int32, _
-      ByVal lpFileName As String) As Int32
-
-    Public Declare Function WritePrivateProfileString Lib "kernel32" Alias _
-      "WritePrivateProfileStringA" (ByVal lpApplicationName As String, _
-      ByVal lpKeyName As String, ByVal lpString As String, _
-      ByVal lpFileName As String) As Int32
 
     '   INI读取函数
     Public Function 读取INI(ByVal 项节 As String, ByVal 键 As String, _

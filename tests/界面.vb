@@ -1,0 +1,108 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+Imports 文件管理器.My
+
+''' <summary>
+''' Runs every test on one thread of its own, since the program's forms are default instances of
+''' that thread, and starts the program as its own start does.
+''' </summary>
+Module 界面
+    Private ReadOnly 队列 As New BlockingCollection(Of Action)
+    Private ReadOnly 线程 As Thread = 开线程()
+
+    Private Function 开线程() As Thread
+        Dim t As New Thread(Sub()
+                                For Each 动作 As Action In 队列.GetConsumingEnumerable()
+                                    动作()
+                                Next
+                            End Sub) With {.IsBackground = True}
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    Public Sub 运行(ByVal 测试 As Action)
+        Dim 错误 As Exception = Nothing
+        Using 完成 As New ManualResetEventSlim()
+            队列.Add(Sub()
+                       Try
+                           测试()
+                       Catch ex As Exception
+                           错误 = ex
+                       End Try
+                       完成.Set()
+                   End Sub)
+            完成.Wait()
+        End Using
+        If 错误 IsNot Nothing Then Throw New Exception(错误.Message, 错误)
+    End Sub
+
+    ReadOnly Property 设置文件夹 As String
+        Get
+            Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "文件管理器X")
+        End Get
+    End Property
+
+    ''' <summary>Closes every page, and opens 主页 the way the program starts.</summary>
+    Public Sub 启动(Optional ByVal 全新 As Boolean = False)
+        With MyProject.Forms
+            .主页 = Nothing
+            .菜单页 = Nothing
+            .备用页 = Nothing
+            .用户选择页 = Nothing
+            .用户设置页 = Nothing
+            .程序设置页 = Nothing
+            .个性装扮页 = Nothing
+            .分类图标选择页 = Nothing
+        End With
+        If 全新 AndAlso Directory.Exists(设置文件夹) Then Directory.Delete(设置文件夹, True)
+        公共模块.当前用户ID = 1
+        MyProject.Forms.主页.Show()
+        等待()
+    End Sub
+
+    ''' <summary>Lets the browser's queued load events run.</summary>
+    Public Sub 等待()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>A click as the mouse gives it: a check box or radio button changes, then Click.</summary>
+    Public Sub 点击(ByVal 控件 As Control)
+        引发(控件, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Public Sub 引发(ByVal 控件 As Object, ByVal 方法 As String, ByVal e As Object)
+        控件.GetType().GetMethod(方法, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(控件, {e})
+    End Sub
+
+    ''' <summary>
+    ''' Does 动作, answering the modal dialog it opens by clicking its button whose text is 按钮, after
+    ''' 准备 has had the dialog form. Returns a message box's text, or the dialog's title.
+    ''' </summary>
+    Public Function 应答(ByVal 动作 As Action, ByVal 按钮 As String, Optional ByVal 准备 As Action(Of Form) = Nothing) As String
+        Dim 已有 As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim 文字 As String = Nothing
+        Dim 计时 As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler 计时.Tick, Sub()
+                                Dim 对话框 As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not 已有.Contains(f))
+                                If 对话框 Is Nothing Then Return
+                                计时.Stop()
+                                Dim 字段 As FieldInfo = 对话框.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                文字 = If(字段 Is Nothing, 对话框.Text, CStr(字段.GetValue(对话框)))
+                                If 准备 IsNot Nothing Then 准备(对话框)
+                                Dim 目标 As Button = 所有控件(对话框).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = 按钮)
+                                目标.PerformClick()
+                            End Sub
+        计时.Start()
+        动作()
+        计时.Dispose()
+        Return 文字
+    End Function
+
+    Public Function 所有控件(ByVal 父 As Control) As IEnumerable(Of Control)
+        Return 父.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(所有控件(c)))
+    End Function
+End Module
