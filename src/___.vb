@@ -48,7 +48,7 @@ Public Class 备用页
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start("http://filemanager.example/")
+        System.Diagnostics.Process.Start("xdg-open", "http://filemanager.example/")
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -57,6 +57,6 @@ Public Class 备用页
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        System.Diagnostics.Process.Start("http://filemanager.example/?id=10")
+        System.Diagnostics.Process.Start("xdg-open", "http://filemanager.example/?id=10")
     End Sub
 End Class

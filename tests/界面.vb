@@ -63,6 +63,27 @@ Module 界面
     End Sub
 
     ''' <summary>Lets the browser's queued load events run.</summary>
+    Public ReadOnly Property 页 As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>A folder tree of its own for one test: 名称 are its subfolders, then one file f.txt.</summary>
+    Public Function 新建目录树(ByVal ParamArray 名称() As String) As String
+        Dim 根 As String = Path.Combine(Path.GetTempPath(), "树" & Guid.NewGuid().ToString("N"))
+        For Each n As String In 名称
+            Directory.CreateDirectory(Path.Combine(根, n))
+        Next
+        File.WriteAllBytes(Path.Combine(根, "f.txt"), New Byte(2099) {})
+        Return 根
+    End Function
+
+    ''' <summary>A path as the program shows it in its address box.</summary>
+    Public Function 地址(ByVal 路径 As String) As String
+        Return 路径.Replace("/", "\")
+    End Function
+
     Public Sub 等待()
         For i As Integer = 1 To 5
             Application.DoEvents()
@@ -74,27 +95,30 @@ Module 界面
         引发(控件, "OnClick", EventArgs.Empty)
     End Sub
 
-    Public Sub 引发(ByVal 控件 As Object, ByVal 方法 As String, ByVal e As Object)
-        控件.GetType().GetMethod(方法, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(控件, {e})
+    ''' <summary>Calls a non-public method, such as the On... method that raises an event.</summary>
+    Public Sub 引发(ByVal 对象 As Object, ByVal 方法 As String, ByVal ParamArray 参数() As Object)
+        Dim 类型 As Type = 对象.GetType()
+        Do Until 类型.GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Any(Function(m) m.Name = 方法 AndAlso m.GetParameters().Length = 参数.Length)
+            类型 = 类型.BaseType
+        Loop
+        类型.GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).First(Function(m) m.Name = 方法 AndAlso m.GetParameters().Length = 参数.Length).Invoke(对象, 参数)
     End Sub
 
     ''' <summary>
-    ''' Does 动作, answering the modal dialog it opens by clicking its button whose text is 按钮, after
-    ''' 准备 has had the dialog form. Returns a message box's text, or the dialog's title.
+    ''' Does 动作, answering the modal dialogs it opens, in turn, by clicking the button whose text is
+    ''' the next of 按钮. Returns each message box's text, or each other dialog's title.
     ''' </summary>
-    Public Function 应答(ByVal 动作 As Action, ByVal 按钮 As String, Optional ByVal 准备 As Action(Of Form) = Nothing) As String
+    Public Function 应答(ByVal 动作 As Action, ByVal ParamArray 按钮() As String) As List(Of String)
         Dim 已有 As New List(Of Form)(Application.OpenForms.Cast(Of Form))
-        Dim 文字 As String = Nothing
+        Dim 文字 As New List(Of String)
         Dim 计时 As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler 计时.Tick, Sub()
-                                Dim 对话框 As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not 已有.Contains(f))
-                                If 对话框 Is Nothing Then Return
-                                计时.Stop()
+                                Dim 对话框 As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not 已有.Contains(f) AndAlso f.Visible)
+                                If 对话框 Is Nothing OrElse 文字.Count = 按钮.Length Then Return
+                                已有.Add(对话框)
                                 Dim 字段 As FieldInfo = 对话框.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                文字 = If(字段 Is Nothing, 对话框.Text, CStr(字段.GetValue(对话框)))
-                                If 准备 IsNot Nothing Then 准备(对话框)
-                                Dim 目标 As Button = 所有控件(对话框).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = 按钮)
-                                目标.PerformClick()
+                                文字.Add(If(字段 Is Nothing, 对话框.Text, CStr(字段.GetValue(对话框))))
+                                所有控件(对话框).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = 按钮(文字.Count - 1)).PerformClick()
                             End Sub
         计时.Start()
         动作()
