@@ -66,8 +66,8 @@ Partial Public Class 主页
         搜索结果容列表.EndUpdate()
     End Sub
 
-    Private Sub 主页_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
-        If My.Forms.程序设置页.关闭时0.Checked Then
+    Private Sub 主页_Closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If My.Forms.程序设置页.关闭时0.Checked AndAlso e.CloseReason <> CloseReason.ApplicationExitCall Then
             ' Cancelling keeps the form alive, so it can be shown again later with its list
             ' intact.
             e.Cancel = True

@@ -565,7 +565,7 @@ Partial Public Class 主页
             End If
 
             值 = 读取INI("常规", "窗口置顶", "", 软件配置INI文件)
-            If 值 = "0" Then
+            If 值 = "1" Then
                 Me.TopMost = True
                 程序设置页.窗口置顶.Checked = True
             End If

@@ -4,7 +4,7 @@ Public Class 启动测试
     <Fact>
     Sub 首次启动写出User1的配置_再次启动显示改过的配置()
         运行(Sub()
-               启动(全新:=True)
+               启动()
                Dim 用户1 As String = Path.Combine(设置文件夹, "User", "1", "User.INI")
                Assert.True(File.Exists(用户1))
                Assert.Equal("User1", 页.主页.BGM用户名.Text)
@@ -16,7 +16,7 @@ Public Class 启动测试
                File.WriteAllText(Path.Combine(设置文件夹, "Install.INI"), "[用户]" & vbLf & "ID=2" & vbLf & "[个性装扮]" & vbLf & "类型=0" & vbLf & "色彩=" & Color.Red.ToArgb())
                Directory.CreateDirectory(Path.Combine(设置文件夹, "User", "2"))
                File.WriteAllText(Path.Combine(设置文件夹, "User", "2", "User.INI"), "[用户]" & vbLf & "Name=小明" & vbLf & "[1]" & vbLf & "启用=1" & vbLf & "名称=文档" & vbLf & "地址=" & 树)
-               启动()
+               启动(保留配置:=True)
                Assert.Equal(2, 公共模块.当前用户ID)
                Assert.Equal("小明", 页.主页.BGM用户名.Text)
                Assert.Equal("文档", 页.主页.目录1.Text)

@@ -44,8 +44,11 @@ Module 界面
         End Get
     End Property
 
-    ''' <summary>Closes every page, and opens 主页 the way the program starts.</summary>
-    Public Sub 启动(Optional ByVal 全新 As Boolean = False)
+    ''' <summary>
+    ''' Closes every page, and opens 主页 the way the program starts: on no settings, or on those that
+    ''' the test before left where 保留配置.
+    ''' </summary>
+    Public Sub 启动(Optional ByVal 保留配置 As Boolean = False)
         With MyProject.Forms
             .主页 = Nothing
             .菜单页 = Nothing
@@ -56,7 +59,7 @@ Module 界面
             .个性装扮页 = Nothing
             .分类图标选择页 = Nothing
         End With
-        If 全新 AndAlso Directory.Exists(设置文件夹) Then Directory.Delete(设置文件夹, True)
+        If Not 保留配置 AndAlso Directory.Exists(设置文件夹) Then Directory.Delete(设置文件夹, True)
         公共模块.当前用户ID = 1
         MyProject.Forms.主页.Show()
         等待()
@@ -118,7 +121,13 @@ Module 界面
                                 已有.Add(对话框)
                                 Dim 字段 As FieldInfo = 对话框.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                 文字.Add(If(字段 Is Nothing, 对话框.Text, CStr(字段.GetValue(对话框))))
-                                所有控件(对话框).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = 按钮(文字.Count - 1)).PerformClick()
+                                Dim 所有按钮 As List(Of Button) = 所有控件(对话框).OfType(Of Button).ToList()
+                                Dim 目标 As Button = 所有按钮.FirstOrDefault(Function(b) b.Text.Replace("&", "") = 按钮(文字.Count - 1))
+                                If 目标 Is Nothing Then
+                                    对话框.Close()
+                                    Throw New InvalidOperationException("no button " & 按钮(文字.Count - 1) & " in " & String.Join("|", 所有按钮.Select(Function(b) b.Text)))
+                                End If
+                                目标.PerformClick()
                             End Sub
         计时.Start()
         动作()
