@@ -24,17 +24,17 @@ Module 界面
 
     Public Sub 运行(ByVal 测试 As Action)
         Dim 错误 As Exception = Nothing
-        Using 完成 As New ManualResetEventSlim()
-            队列.Add(Sub()
-                       Try
-                           测试()
-                       Catch ex As Exception
-                           错误 = ex
-                       End Try
-                       完成.Set()
-                   End Sub)
-            完成.Wait()
-        End Using
+        Dim 完成 As New ManualResetEventSlim()
+        队列.Add(Sub()
+                   Try
+                       测试()
+                   Catch ex As Exception
+                       错误 = ex
+                   End Try
+                   完成.Set()
+               End Sub)
+        ' A dialog that nothing answers would hold the thread: the test fails instead of hanging.
+        If Not 完成.Wait(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("the test did not finish; a dialog may be open")
         If 错误 IsNot Nothing Then Throw New Exception(错误.Message, 错误)
     End Sub
 
