@@ -28,7 +28,7 @@ Public Class 启动测试
 
     <Fact>
     Sub INI缺节缺键给默认值_写入保留其他键_长值截断()
-        Dim 文件 As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".INI")
+        Dim 文件 As String = Path.Combine(新建目录树(), "测试.INI")
         Assert.Equal("默认", 读取INI("常规", "窗口置顶", "默认", 文件))
 
         Assert.Equal(1, 写入INI("常规", "窗口置顶", "1", 文件))
@@ -49,7 +49,7 @@ Public Class 启动测试
 
     <Fact>
     Sub INI节名键名不分大小写()
-        Dim 文件 As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".INI")
+        Dim 文件 As String = Path.Combine(新建目录树(), "测试.INI")
         File.WriteAllText(文件, "[User]" & vbLf & "Name = Ann" & vbLf)
         Assert.Equal("Ann", 读取INI("USER", "name", "", 文件))
         写入INI("user", "NAME", "Bob", 文件)

@@ -74,7 +74,8 @@ Module 界面
 
     ''' <summary>A folder tree of its own for one test: 名称 are its subfolders, then one file f.txt.</summary>
     Public Function 新建目录树(ByVal ParamArray 名称() As String) As String
-        Dim 根 As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "树" & Guid.NewGuid().ToString("N"))).FullName
+        ' Under HOME, which the test command makes new, so the file dialogs list only the test's own files.
+        Dim 根 As String = Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "树" & Guid.NewGuid().ToString("N"))).FullName
         For Each n As String In 名称
             Directory.CreateDirectory(Path.Combine(根, n))
         Next

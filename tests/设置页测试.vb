@@ -6,7 +6,7 @@ Public Class 设置页测试
     End Function
 
     Private Shared Function 图片文件() As String
-        Dim 文件 As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
+        Dim 文件 As String = Path.Combine(新建目录树(), "头像.png")
         Using 图 As New Bitmap(4, 4)
             图.Save(文件, Imaging.ImageFormat.Png)
         End Using
