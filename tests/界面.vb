@@ -102,10 +102,12 @@ Module 界面
     ''' <summary>Calls a non-public method, such as the On... method that raises an event.</summary>
     Public Sub 引发(ByVal 对象 As Object, ByVal 方法 As String, ByVal ParamArray 参数() As Object)
         Dim 类型 As Type = 对象.GetType()
-        Do Until 类型.GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Any(Function(m) m.Name = 方法 AndAlso m.GetParameters().Length = 参数.Length)
+        Dim 找到 As MethodInfo = Nothing
+        Do While 找到 Is Nothing
+            找到 = 类型.GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).FirstOrDefault(Function(m) m.Name = 方法 AndAlso m.GetParameters().Length = 参数.Length)
             类型 = 类型.BaseType
         Loop
-        类型.GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).First(Function(m) m.Name = 方法 AndAlso m.GetParameters().Length = 参数.Length).Invoke(对象, 参数)
+        找到.Invoke(对象, 参数)
     End Sub
 
     ''' <summary>
