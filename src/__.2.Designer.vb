@@ -1965,7 +1965,7 @@ Partial Class 主页
         '主页
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 17.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1571, 940)
         Me.Controls.Add(Me.搜索结果容器)
         Me.Controls.Add(Me.投影底图)

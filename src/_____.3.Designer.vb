@@ -996,7 +996,7 @@ Partial Class 用户设置页
         '用户设置页
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 17.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1410, 829)
         Me.Controls.Add(Me.修改提示框)
         Me.Controls.Add(Me.默认头像)

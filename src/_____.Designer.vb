@@ -438,7 +438,7 @@ Partial Class 个性装扮页
         '个性装扮页
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 17.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1229, 853)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.BGM)

@@ -35,6 +35,28 @@ Public Class 页面测试
            End Sub)
     End Sub
 
+    ''' <summary>True when 控件 is seen whole: inside the client area of each control that holds it.</summary>
+    Private Shared Function 看得见(ByVal 控件 As Control) As Boolean
+        Dim 区域 As Rectangle = 控件.Parent.RectangleToScreen(控件.Bounds)
+        Dim 父 As Control = 控件.Parent
+        Do While 父 IsNot Nothing
+            If Not 父.RectangleToScreen(父.ClientRectangle).Contains(区域) Then Return False
+            父 = 父.Parent
+        Loop
+        Return True
+    End Function
+
+    <Fact>
+    Sub 状态栏和第八个标签行在窗口之内()
+        运行(Sub()
+               启动()
+               Assert.True(看得见(页.主页.状态信息))
+               页.用户设置页.Show()
+               等待()
+               Assert.True(看得见(页.用户设置页.启用8))
+           End Sub)
+    End Sub
+
     <Fact>
     Sub 菜单页打开各页_退出要先答是()
         运行(Sub()
