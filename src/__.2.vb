@@ -72,6 +72,8 @@ Partial Public Class 主页
             ' intact.
             e.Cancel = True
             Hide()
+        Else
+            托盘图标.Visible = False
         End If
     End Sub
 End Class

@@ -19,6 +19,7 @@ Public Class 页面测试
                主页.Close()
                Assert.False(主页.IsDisposed)
                Assert.False(主页.Visible)
+               Assert.True(主页.托盘图标.Visible)
                引发(主页, "托盘图标_MouseDown", 主页.托盘图标, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
                Assert.True(页.菜单页.Visible)
                引发(主页, "托盘图标_MouseDown", 主页.托盘图标, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
@@ -32,6 +33,7 @@ Public Class 页面测试
                页.程序设置页.关闭时1.Checked = True
                点击(主页.B关闭)
                Assert.False(主页.Visible OrElse 页.备用页.Visible)
+               Assert.False(主页.托盘图标.Visible)
            End Sub)
     End Sub
 
