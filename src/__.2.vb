@@ -21,11 +21,14 @@ Partial Public Class 主页
     End Sub
 
     Private Sub 开始搜索_Click(sender As System.Object, e As System.EventArgs) Handles 开始搜索.Click
+        If Not Directory.Exists(B地址.Text) Then
+            MsgBox("文件夹不存在，请检查或刷新此项！", MsgBoxStyle.Information)
+            Exit Sub
+        End If
         搜索结果容列表.Items.Clear()
         Dim path As String = ""
         path = B地址.Text
         Dim dir As New DirectoryInfo(path)
-        ' A missing or invalid path throws here, after the list has already been cleared.
         Dim d() As DirectoryInfo = dir.GetDirectories()
         搜索结果容列表.BeginUpdate()
         For i As Integer = 0 To d.Length - 1

@@ -206,42 +206,45 @@ Partial Public Class 主页
                     DB容器20个.BringToFront()
                 End If
 
-                ' Buttons are indexed by the folder's position in GetDirectories. A hidden folder
-                ' still uses up its slot, as a hidden, disabled button.
+                ' Buttons are indexed by the number of folders shown so far, so hidden folders use
+                ' up no slot.
+                Dim 按钮序号 As Integer = 0
                 For i = 0 To UBound(当前目录文件夹)
                     Dim 当前目录文件夹信息 As New DirectoryInfo(当前目录文件夹(i))
 
                     If 程序设置页.加载隐藏文件夹.Checked = True Then
 
-                        功能按钮(i).Text = 当前目录文件夹信息.Name
-                        功能按钮(i).Tag = 当前目录文件夹(i)
+                        功能按钮(按钮序号).Text = 当前目录文件夹信息.Name
+                        功能按钮(按钮序号).Tag = 当前目录文件夹(i)
 
-                        功能按钮(i).Visible = True
+                        功能按钮(按钮序号).Visible = True
 
-                        功能按钮(i).Enabled = True
+                        功能按钮(按钮序号).Enabled = True
+                        按钮序号 += 1
 
 
                     Else
                         If 当前目录文件夹信息.Attributes And FileAttributes.Hidden Then
 
-                            功能按钮(i).Enabled = False
-                            功能按钮(i).Visible = False
-                            功能按钮(i).Text = ""
+                            功能按钮(按钮序号).Enabled = False
+                            功能按钮(按钮序号).Visible = False
+                            功能按钮(按钮序号).Text = ""
                         Else
 
-                            功能按钮(i).Text = 当前目录文件夹信息.Name
-                            功能按钮(i).Tag = 当前目录文件夹(i)
+                            功能按钮(按钮序号).Text = 当前目录文件夹信息.Name
+                            功能按钮(按钮序号).Tag = 当前目录文件夹(i)
 
-                            功能按钮(i).Visible = True
+                            功能按钮(按钮序号).Visible = True
 
-                            功能按钮(i).Enabled = True
+                            功能按钮(按钮序号).Enabled = True
+                            按钮序号 += 1
                         End If
 
 
                     End If
                     ' Stops filling once the chosen set runs out of buttons. Folders beyond the
                     ' last button get no button.
-                    If i = UBound(功能按钮) Then Exit For
+                    If 按钮序号 > UBound(功能按钮) Then Exit For
 
 
                 Next
@@ -560,7 +563,7 @@ Partial Public Class 主页
                 Dim PIC As String
                 PIC = 读取INI("个性装扮", "图片", "", 软件配置INI文件)
                 If File.Exists(PIC) Then
-                    BGM框架.BackgroundImage = Image.FromFile(PIC)
+                    BGM框架.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(PIC)))
                 End If
             End If
 
@@ -594,6 +597,7 @@ Partial Public Class 主页
 
 
                 Catch ex As Exception
+                    Regkey.Close()
                     程序设置页.开机启动.Checked = False
                     写入INI("常规", "开机启动", "0", 软件配置INI文件)
 
@@ -698,11 +702,11 @@ Partial Public Class 主页
             ' to the default image.
             For i = 1 To 6
 
-                p = INI文件夹 & "User\" & i & "\User.ini"
+                p = INI文件夹 & "User\" & i & "\User.INI"
 
                 用户头像 = 读取INI("用户", "头像", "", p)
                 If File.Exists(用户头像) Then
-                    PIC(i).Image = Image.FromFile(用户头像)
+                    PIC(i).Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(用户头像)))
                 Else
                     PIC(i).Image = 用户设置页.默认头像.Image()
                 End If
@@ -720,7 +724,7 @@ Partial Public Class 主页
 
             用户头像 = 读取INI("用户", "头像", "", 用户配置INI文件)
             If File.Exists(用户头像) Then
-                BGM头像.Image = Image.FromFile(用户头像)
+                BGM头像.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(用户头像)))
                 用户设置页.用户头像.Image = BGM头像.Image
             Else
                 BGM头像.Image = 用户设置页.默认头像.Image

@@ -1,6 +1,6 @@
 Public Class 用户设置页
     Private 需要更改的TEXT As TextBox
-    Private 修改提示框显示 As Boolean = True '用来标记是否在修改提示框中
+    Private 修改提示框显示 As Boolean = False '用来标记是否在修改提示框中
     ''' <summary>
     ''' The address boxes are ReadOnly, so this only fires from code. Tag "1" to "8" is both the
     ''' 上侧文件夹 index and the INI section.
@@ -97,9 +97,10 @@ Public Class 用户设置页
         修改提示框.Visible = False
         选择文件.Filter = "头像图片(*.gif;*.jpg;*.png)|*.gif;*.jpg;*.png"
         If 选择文件.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' FromFile runs first, so a bad file throws before the display or the INI is touched.
+            ' The image is read first, so a bad file throws before the display or the INI is touched.
+            ' It is read from a copy in memory, so the chosen file isn't held open.
             Try
-                用户头像.Image = Image.FromFile(选择文件.FileName)
+                用户头像.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(选择文件.FileName)))
                 主页.BGM头像.Image = 用户头像.Image
                 PIC(当前用户ID).Image = 用户头像.Image
                 写入INI("用户", "头像", 选择文件.FileName, 用户配置INI文件)

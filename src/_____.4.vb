@@ -117,7 +117,7 @@ Public Class 程序设置页
 
         Else
             sender.tag = 0
-            注册表项目.DeleteValue("文件管理器X")
+            注册表项目.DeleteValue("文件管理器X", False)
         End If
         注册表项目.Close()
         写入INI("常规", "开机启动", sender.tag, 软件配置INI文件)

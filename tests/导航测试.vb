@@ -23,6 +23,10 @@ Public Class 导航测试
                Assert.Equal({"A", "B"}, 可见按钮(左侧文件夹10))
                Assert.Equal(Path.Combine(树, "A"), 左侧文件夹10.First(Function(b) b.Text = "A").Tag)
 
+               ' Ten shown subfolders fill the ten buttons, whatever place the hidden ones take.
+               打开标签(页.主页.目录2, 新建目录树(Enumerable.Range(1, 10).SelectMany(Function(i) {"子" & i, ".隐" & i}).ToArray()))
+               Assert.Equal(10, 可见按钮(左侧文件夹10).Count)
+
                页.程序设置页.加载隐藏文件夹.Checked = True
                打开标签(页.主页.目录2, 树)
                Assert.Equal({".隐藏", "A", "B"}, 可见按钮(左侧文件夹10))
@@ -162,6 +166,10 @@ Public Class 导航测试
                Assert.Equal(行("A").ImageIndex, 行("B").ImageIndex)
                Assert.NotEqual(行("A").ImageIndex, 行("f.txt").ImageIndex)
                Assert.Same(页.主页.搜索结果容列表.SmallImageList.Images(行("f.txt").ImageIndex).GetType(), GetType(Bitmap))
+
+               页.主页.B地址.Text = 地址(树) & "缺"
+               Assert.Contains("文件夹不存在", 应答(Sub() 点击(页.主页.开始搜索), "OK").Single())
+               Assert.Equal(4, 页.主页.搜索结果容列表.Items.Count)
            End Sub)
     End Sub
 End Class

@@ -84,6 +84,7 @@ Public Class 设置页测试
                Assert.Equal(3, 公共模块.当前用户ID)
                页.用户选择页.Show()
                Assert.Equal(Color.FromArgb(245, 245, 220), 页.用户选择页.用户Panel3.BackColor)
+               Assert.Equal("User1", 页.用户选择页.User1.Text)
            End Sub)
     End Sub
 

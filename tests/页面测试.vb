@@ -110,6 +110,11 @@ Public Class 页面测试
                Assert.False(页.主页.TopMost)
                Assert.Equal("0", 软件配置("常规", "开机启动"))
                Assert.Null(Microsoft.Win32.Registry.CurrentUser.OpenSubKey(启动项).GetValue("文件管理器X"))
+               ' A Run value removed outside the program still lets the option be turned off.
+               点击(设置.开机启动)
+               Microsoft.Win32.Registry.CurrentUser.OpenSubKey(启动项, True).DeleteValue("文件管理器X")
+               点击(设置.开机启动)
+               Assert.Equal("0", 软件配置("常规", "开机启动"))
                启动(保留配置:=True)
                Assert.False(页.主页.TopMost)
            End Sub)
