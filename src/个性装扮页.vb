@@ -29,7 +29,7 @@ Public Class 个性装扮页
 
     Private Sub 标题Tile_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 标题Tile.MouseDown, 标题栏.MouseDown
         移动窗体ReleaseCapture()
-        移动窗体SendMessage(Me.Handle, 274, 61458, 0)
+        移动窗体SendMessage(Me.Handle, WM_SYSCOMMAND, SC_MOVE + HTCAPTION, 0)
     End Sub
 
     ''' <summary>

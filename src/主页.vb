@@ -647,7 +647,7 @@ Partial Public Class 主页
     Private Sub BGM标题_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BGM标题.MouseDown
 
         移动窗体ReleaseCapture()
-        移动窗体SendMessage(Me.Handle, &H112, &HF012, 0)
+        移动窗体SendMessage(Me.Handle, WM_SYSCOMMAND, SC_MOVE + HTCAPTION, 0)
 
     End Sub
 

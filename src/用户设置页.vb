@@ -78,7 +78,7 @@ Public Class 用户设置页
     Private Sub 标题Tile_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles 标题栏.MouseDown, 标题Tile.MouseDown
         修改提示框.Visible = False
         移动窗体ReleaseCapture()
-        移动窗体SendMessage(Me.Handle, &H112, &HF012, 0)
+        移动窗体SendMessage(Me.Handle, WM_SYSCOMMAND, SC_MOVE + HTCAPTION, 0)
     End Sub
 
     ''' <summary>

@@ -14,7 +14,7 @@ Public Class 用户选择页
     ''' </summary>
     Private Sub 标题Tile_MouseDown(sender As Object, e As MouseEventArgs) Handles 标题Tile.MouseDown, 标题栏.MouseDown
         移动窗体ReleaseCapture()
-        移动窗体SendMessage(Me.Handle, &H112, &HF012, 0)
+        移动窗体SendMessage(Me.Handle, WM_SYSCOMMAND, SC_MOVE + HTCAPTION, 0)
     End Sub
 
     Private Sub 标题最大化_Click(sender As Object, e As EventArgs) Handles 标题最大化.Click

@@ -11,12 +11,12 @@ Public Class 程序设置页
     End Sub
 
     ''' <summary>
-    ''' Releasing mouse capture first lets the WM_SYSCOMMAND move (&amp;HF012) take over, so the
-    ''' borderless window can be dragged by its title bar.
+    ''' Releasing mouse capture first lets the WM_SYSCOMMAND move (SC_MOVE + HTCAPTION) take over,
+    ''' so the borderless window can be dragged by its title bar.
     ''' </summary>
     Private Sub 标题Tile_MouseDown(sender As Object, e As MouseEventArgs) Handles 标题栏.MouseDown, 标题Tile.MouseDown
         移动窗体ReleaseCapture()
-        移动窗体SendMessage(Handle, &H112, &HF012, 0)
+        移动窗体SendMessage(Handle, WM_SYSCOMMAND, SC_MOVE + HTCAPTION, 0)
     End Sub
 
     Private Sub 标题最大化_Click(sender As Object, e As EventArgs) Handles 标题最大化.Click
