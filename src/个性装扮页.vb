@@ -4,7 +4,7 @@ Public Class 个性装扮页
     ''' The designer surface is larger and holds two group boxes placed beyond BGM; shrinking the
     ''' form to BGM's size keeps them out of view.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 个性装扮页_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Size = BGM.Size
         Me.Icon = 主页.Icon
         Me.CenterToScreen()
@@ -43,7 +43,7 @@ Public Class 个性装扮页
         写入INI("个性装扮", "色彩", sender.BACKCOLOR.ToArgb, 软件配置INI文件)
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles 自定义色彩.LinkClicked
+    Private Sub 自定义色彩_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles 自定义色彩.LinkClicked
         If 选择颜色.ShowDialog = Windows.Forms.DialogResult.OK Then
             主页.BGM框架.BackgroundImage = Nothing
             主页.BGM框架.BackColor = 选择颜色.Color

@@ -35,7 +35,7 @@ Partial Public Class 主页
     ''' replace the ID and rebuild the paths, so 加载用户配置 must run after it, and 目录1 is clicked only
     ''' once the tabs are loaded.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 主页_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         Me.SetStyle(0, True)
@@ -91,7 +91,7 @@ Partial Public Class 主页
     End Sub
 
     '切换目录按钮点击事件
-    Private Sub TB0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 目录1.Click, 目录2.Click, 目录3.Click, 目录4.Click, 目录5.Click, 目录6.Click, 目录7.Click, 目录8.Click
+    Private Sub 目录1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 目录1.Click, 目录2.Click, 目录3.Click, 目录4.Click, 目录5.Click, 目录6.Click, 目录7.Click, 目录8.Click
 
         Try
             ' Remembers the last highlighted tab, so only one tab shows the highlight image at a
@@ -147,8 +147,8 @@ Partial Public Class 主页
 
                 Web浏览器.Navigate(t)
 
-                Dim 隐藏文件夹数 As Integer
-                隐藏文件夹数 = 0
+                Dim 可见文件夹数 As Integer
+                可见文件夹数 = 0
                 Dim 当前目录文件夹() As String
                 当前目录文件夹 = Directory.GetDirectories(t)
 
@@ -162,7 +162,7 @@ Partial Public Class 主页
                     '： 如果设置了显示隐藏文件夹，那当前目录中有多少文件夹
                     If 程序设置页.加载隐藏文件夹.Checked = True Then
 
-                        隐藏文件夹数 = 当前目录文件夹.Length
+                        可见文件夹数 = 当前目录文件夹.Length
 
                     Else
 
@@ -174,7 +174,7 @@ Partial Public Class 主页
                         Else
 
 
-                            隐藏文件夹数 = 隐藏文件夹数 + 1
+                            可见文件夹数 = 可见文件夹数 + 1
 
                         End If
 
@@ -184,7 +184,7 @@ Partial Public Class 主页
                 Next
 
                 Dim 当前目录文件夹数 As Integer
-                当前目录文件夹数 = 隐藏文件夹数
+                当前目录文件夹数 = 可见文件夹数
 
 
                 ' The counted number of visible subfolders picks the smallest button set that
@@ -332,7 +332,7 @@ Partial Public Class 主页
 
 
             Dim i, k, 最大索引 As Integer
-            Dim directories(), directorys() As String
+            Dim directories(), files() As String
 
 
             ' A path deeper than the segment buttons is cut off. Only the first UBound(地址分割)+1
@@ -409,7 +409,7 @@ Partial Public Class 主页
 
 
             directories = Directory.GetDirectories(x)
-            directorys = Directory.GetFiles(x)
+            files = Directory.GetFiles(x)
 
             状态信息.Text = ""
             ' Length compared with Nothing means compared with 0. A zero count is left out, so the
@@ -418,8 +418,8 @@ Partial Public Class 主页
                 状态信息.Text = directories.Length & " 个文件夹" & Space(5)
             End If
 
-            If Not directorys.Length = Nothing Then
-                状态信息.Text = 状态信息.Text & directorys.Length & " 个文件"
+            If Not files.Length = Nothing Then
+                状态信息.Text = 状态信息.Text & files.Length & " 个文件"
             End If
 
             ' The view-mode numbers match the 文件夹视图 values 2 and 4 stored in the INI. With 文件夹视图0,
@@ -586,12 +586,12 @@ Partial Public Class 主页
                 Regkey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
 
                 Try
-                    Dim RunStopValue As String
+                    Dim 启动项路径 As String
 
-                    RunStopValue = Regkey.GetValue("文件管理器X")
+                    启动项路径 = Regkey.GetValue("文件管理器X")
                     ' Rewrites the Run entry only when it differs from the current executable
                     ' path. That keeps it correct after the program moves.
-                    If RunStopValue <> Application.ExecutablePath Then Regkey.SetValue("文件管理器X", Application.ExecutablePath)
+                    If 启动项路径 <> Application.ExecutablePath Then Regkey.SetValue("文件管理器X", Application.ExecutablePath)
 
                     Regkey.Close()
 
@@ -690,7 +690,7 @@ Partial Public Class 主页
     Private Sub 加载用户配置_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 加载用户配置.Click
 
 
-        Dim 用户头像 As String
+        Dim 值 As String
 
         Dim p As String
 
@@ -704,27 +704,27 @@ Partial Public Class 主页
 
                 p = INI文件夹 & "User\" & i & "\User.INI"
 
-                用户头像 = 读取INI("用户", "头像", "", p)
-                If File.Exists(用户头像) Then
-                    PIC(i).Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(用户头像)))
+                值 = 读取INI("用户", "头像", "", p)
+                If File.Exists(值) Then
+                    PIC(i).Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(值)))
                 Else
                     PIC(i).Image = 用户设置页.默认头像.Image()
                 End If
 
 
-                用户头像 = 读取INI("用户", "Name", "", p)
-                TNAME(i).Text = 用户头像
+                值 = 读取INI("用户", "Name", "", p)
+                TNAME(i).Text = 值
 
             Next
 
-            用户头像 = 读取INI("用户", "Name", "", 用户配置INI文件)
-            BGM用户名.Text = 用户头像
-            用户设置页.用户名.Text = 用户头像
-            用户选择页.当前用户Label.Text = "当前用户：" & 用户头像
+            值 = 读取INI("用户", "Name", "", 用户配置INI文件)
+            BGM用户名.Text = 值
+            用户设置页.用户名.Text = 值
+            用户选择页.当前用户Label.Text = "当前用户：" & 值
 
-            用户头像 = 读取INI("用户", "头像", "", 用户配置INI文件)
-            If File.Exists(用户头像) Then
-                BGM头像.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(用户头像)))
+            值 = 读取INI("用户", "头像", "", 用户配置INI文件)
+            If File.Exists(值) Then
+                BGM头像.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(值)))
                 用户设置页.用户头像.Image = BGM头像.Image
             Else
                 BGM头像.Image = 用户设置页.默认头像.Image
@@ -737,9 +737,9 @@ Partial Public Class 主页
                 ' Tabs are the INI sections "1" to "8". Their visibility comes from 启用 = "1".
                 For i = 1 To 8
 
-                    用户头像 = 读取INI(i, "启用", "", 用户配置INI文件)
+                    值 = 读取INI(i, "启用", "", 用户配置INI文件)
 
-                    If 用户头像 = "1" Then
+                    If 值 = "1" Then
 
                         分类启用(i).Checked = True
 
@@ -903,7 +903,7 @@ Partial Public Class 主页
 
     End Sub
 
-    Private Sub B搜索框容器_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B搜索框容器.Click
+    Private Sub B搜索框容器_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B搜索框容器.Click
         B搜索内容.Focus()
     End Sub
 End Class

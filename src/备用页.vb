@@ -1,6 +1,6 @@
 Public Class 备用页
 
-    Private Sub 用户切换设置页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 备用页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = 主页.Icon
         ' The form is 1628x972 to hold spare group boxes; shrinking to BGM's 327x480 shows only
         ' the dialog.
@@ -31,7 +31,7 @@ Public Class 备用页
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles 打赏开关.CheckedChanged
+    Private Sub 打赏开关_CheckedChanged(sender As Object, e As EventArgs) Handles 打赏开关.CheckedChanged
 
     End Sub
 

@@ -61,7 +61,7 @@ Public Class 用户设置页
         分类图标选择页.Top = MousePosition.Y
     End Sub
 
-    Private Sub 设置页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 用户设置页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = 主页.Icon
         标题Tile.Text = Me.Text
         ' Shrinking to BGM's size pushes the parked controls out of the visible window, such as

@@ -1,6 +1,6 @@
 Public Class 用户选择页
 
-    Private Sub 用户切换设置页_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub 用户选择页_Load(sender As Object, e As EventArgs) Handles Me.Load
         Icon = 主页.Icon
         ' Shrinking to BGM's 471×356 keeps the controls placed beyond it, including 当前用户显示处理,
         ' off-screen.
@@ -35,24 +35,24 @@ Public Class 用户选择页
     Private Sub UserOpen1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles UserOpen1.LinkClicked, UserOpen2.LinkClicked, UserOpen3.LinkClicked, UserOpen4.LinkClicked, UserOpen5.LinkClicked, UserOpen6.LinkClicked
         当前用户ID = sender.TAG
 
-        Dim TEMP文本 As String = "用户1"
+        Dim 用户名 As String = "用户1"
 
         Select Case sender.TAG
             Case 1
-                TEMP文本 = User1.Text
+                用户名 = User1.Text
             Case 2
-                TEMP文本 = User2.Text
+                用户名 = User2.Text
             Case 3
-                TEMP文本 = User3.Text
+                用户名 = User3.Text
             Case 4
-                TEMP文本 = User4.Text
+                用户名 = User4.Text
             Case 5
-                TEMP文本 = User5.Text
+                用户名 = User5.Text
             Case 6
-                TEMP文本 = User6.Text
+                用户名 = User6.Text
         End Select
 
-        当前用户Label.Text = "当前用户：" & TEMP文本
+        当前用户Label.Text = "当前用户：" & 用户名
         当前用户INI文件夹 = INI文件夹 & "User\" & 当前用户ID & "\"
         用户配置INI文件 = 当前用户INI文件夹 & "User.INI"
 

@@ -1,6 +1,6 @@
 Public Class 程序设置页
 
-    Private Sub 设置页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 程序设置页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Icon = 主页.Icon
         ' The designer client area is larger than BGM; shrinking to BGM keeps PictureBox3 at
         ' (776,474) out of view.
@@ -106,8 +106,8 @@ Public Class 程序设置页
             sender.tag = 1
             注册表项目.SetValue("文件管理器X", Application.ExecutablePath)
             ' Reading the value back confirms the write took effect.
-            Dim UHPPath As String = 注册表项目.GetValue("文件管理器X") '代码检测键是否存在，不存在为空
-            If UHPPath <> Application.ExecutablePath Then
+            Dim 启动项路径 As String = 注册表项目.GetValue("文件管理器X") '代码检测键是否存在，不存在为空
+            If 启动项路径 <> Application.ExecutablePath Then
                 MsgBox("创建开机启动项失败！", vbExclamation)
                 ' Exits before the INI write, so a failed startup entry is never saved.
                 sender.Checked = False

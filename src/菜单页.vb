@@ -11,7 +11,7 @@ Public Class 菜单页
         Me.Hide()
     End Sub
 
-    Private Sub FlowLayoutPanel3_Paint(sender As Object, e As PaintEventArgs) Handles BGM.Paint
+    Private Sub BGM_Paint(sender As Object, e As PaintEventArgs) Handles BGM.Paint
 
     End Sub
 
