@@ -183,18 +183,14 @@ Partial Public Class 主页
 
                 Next
 
-                Dim 当前目录文件夹数 As Integer
-                当前目录文件夹数 = 可见文件夹数
-
-
                 ' The counted number of visible subfolders picks the smallest button set that
                 ' fits. For example, 12 folders use the 15-button container, and 25 folders use
                 ' the 20-button one.
-                If 当前目录文件夹数 < 11 Then
+                If 可见文件夹数 < 11 Then
                     功能按钮 = 左侧文件夹10
                     DB容器10个.BringToFront()
 
-                ElseIf 当前目录文件夹数 < 16 Then
+                ElseIf 可见文件夹数 < 16 Then
 
                     功能按钮 = 左侧文件夹15
                     DB容器15个.BringToFront()
@@ -491,7 +487,6 @@ Partial Public Class 主页
         ' Always disabled after a click. DocumentCompleted enables it again if the new location
         ' has a parent.
         B上一级.Enabled = False
-        Return
     End Sub
 
     Private Sub B关闭_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B关闭.Click
@@ -509,9 +504,6 @@ Partial Public Class 主页
     End Sub
 
     Private Sub B关闭_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles B关闭.DragOver
-
-        Return
-
 
     End Sub
 
@@ -538,9 +530,7 @@ Partial Public Class 主页
 
     Private Sub 加载配置_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 加载配置.Click
 
-        Dim i As Integer
         Dim 值 As String
-        i = 0
         If File.Exists(软件配置INI文件) Then
 
             '读取软件配置INI，获取上一次登录的用户

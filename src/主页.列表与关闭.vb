@@ -26,9 +26,7 @@ Partial Public Class 主页
             Exit Sub
         End If
         搜索结果容列表.Items.Clear()
-        Dim path As String = ""
-        path = B地址.Text
-        Dim dir As New DirectoryInfo(path)
+        Dim dir As New DirectoryInfo(B地址.Text)
         Dim d() As DirectoryInfo = dir.GetDirectories()
         搜索结果容列表.BeginUpdate()
         For i As Integer = 0 To d.Length - 1
@@ -43,7 +41,6 @@ Partial Public Class 主页
                 .SubItems.Add("")
             End With
             搜索结果容列表.Items.Add(item)
-            item = Nothing
         Next
         Dim d1() As FileInfo = dir.GetFiles
         For i As Integer = 0 To d1.Length - 1

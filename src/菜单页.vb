@@ -35,8 +35,7 @@ Public Class 菜单页
         ' Hidden before asking so the topmost menu cannot cover the message box; after No the menu
         ' stays hidden.
         Me.Hide()
-        Dim answer = MsgBox("确定要退出文件管理吗？", vbYesNo + vbInformation, "退出")
-        If answer = MsgBoxResult.Yes Then
+        If MsgBox("确定要退出文件管理吗？", vbYesNo + vbInformation, "退出") = MsgBoxResult.Yes Then
             Application.Exit()
         End If
     End Sub
