@@ -57,7 +57,7 @@ Public Class 个性装扮页
             ' If loading the picture throws, neither setting is written, so the saved settings
             ' still match the background on screen.
             Try
-                主页.BGM框架.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(选择图片.FileName)))
+                主页.BGM框架.BackgroundImage = 读取图片(选择图片.FileName)
                 写入INI("个性装扮", "类型", "1", 软件配置INI文件)
                 写入INI("个性装扮", "图片", 选择图片.FileName, 软件配置INI文件)
             Catch ex As Exception

@@ -553,7 +553,7 @@ Partial Public Class 主页
                 Dim PIC As String
                 PIC = 读取INI("个性装扮", "图片", "", 软件配置INI文件)
                 If File.Exists(PIC) Then
-                    BGM框架.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(PIC)))
+                    BGM框架.BackgroundImage = 读取图片(PIC)
                 End If
             End If
 
@@ -696,7 +696,7 @@ Partial Public Class 主页
 
                 值 = 读取INI("用户", "头像", "", p)
                 If File.Exists(值) Then
-                    PIC(i).Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(值)))
+                    PIC(i).Image = 读取图片(值)
                 Else
                     PIC(i).Image = 用户设置页.默认头像.Image()
                 End If
@@ -714,7 +714,7 @@ Partial Public Class 主页
 
             值 = 读取INI("用户", "头像", "", 用户配置INI文件)
             If File.Exists(值) Then
-                BGM头像.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(值)))
+                BGM头像.Image = 读取图片(值)
                 用户设置页.用户头像.Image = BGM头像.Image
             Else
                 BGM头像.Image = 用户设置页.默认头像.Image

@@ -232,4 +232,12 @@ Module 公共模块
 
 
     End Function
+
+    ''' <summary>
+    ''' Reads a picture from a copy of the file in memory, so the file isn't held open while the
+    ''' picture is shown.
+    ''' </summary>
+    Public Function 读取图片(ByVal 文件路径 As String) As Image
+        Return Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(文件路径)))
+    End Function
 End Module

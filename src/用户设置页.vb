@@ -98,9 +98,8 @@ Public Class 用户设置页
         选择文件.Filter = "头像图片(*.gif;*.jpg;*.png)|*.gif;*.jpg;*.png"
         If 选择文件.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The image is read first, so a bad file throws before the display or the INI is touched.
-            ' It is read from a copy in memory, so the chosen file isn't held open.
             Try
-                用户头像.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(选择文件.FileName)))
+                用户头像.Image = 读取图片(选择文件.FileName)
                 主页.BGM头像.Image = 用户头像.Image
                 PIC(当前用户ID).Image = 用户头像.Image
                 写入INI("用户", "头像", 选择文件.FileName, 用户配置INI文件)
